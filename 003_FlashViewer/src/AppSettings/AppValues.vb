@@ -1,0 +1,7 @@
+Namespace AppSettings
+    Module AppValues
+        Public RetryCount As Integer
+        Public MaxAttempts As Integer
+        Public DisplayName As String
+    End Module
+End Namespace
