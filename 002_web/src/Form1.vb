@@ -269,33 +269,33 @@ Public Class Form1
     End Sub
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
         ' Records the cursor offset inside the window when the drag starts.
-        xx = Control.MousePosition.X - Me.Location.X
-        yy = Control.MousePosition.Y - Me.Location.Y
+        a = Control.MousePosition.X - Me.Location.X
+        b = Control.MousePosition.Y - Me.Location.Y
     End Sub
     Private Sub PictureBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         If Control.MouseButtons = Windows.Forms.MouseButtons.Left Then
             Dim tmpX As Integer = Control.MousePosition.X - Me.Location.X
             Dim tmpY As Integer = Control.MousePosition.Y - Me.Location.Y
-            ' Location.X + tmpX - xx equals MousePosition.X - xx, so the cursor keeps its grab
-            ' offset. For example, a press at x 500 with the form at 400 gives xx = 100; moving to
+            ' Location.X + tmpX - a equals MousePosition.X - a, so the cursor keeps its grab
+            ' offset. For example, a press at x 500 with the form at 400 gives a = 100; moving to
             ' 530 puts Left at 430.
-            Me.Left = Me.Location.X + tmpX - xx
-            Me.Top = Me.Location.Y + tmpY - yy
+            Me.Left = Me.Location.X + tmpX - a
+            Me.Top = Me.Location.Y + tmpY - b
         End If
     End Sub
     ''' <summary>
     ''' PictureBox5, the top strip, drags the window the same way as PictureBox1.
     ''' </summary>
     Private Sub PictureBox5_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseDown
-        xx = Control.MousePosition.X - Me.Location.X
-        yy = Control.MousePosition.Y - Me.Location.Y
+        a = Control.MousePosition.X - Me.Location.X
+        b = Control.MousePosition.Y - Me.Location.Y
     End Sub
     Private Sub PictureBox5_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseMove
         If Control.MouseButtons = Windows.Forms.MouseButtons.Left Then
             Dim tmpX As Integer = Control.MousePosition.X - Me.Location.X
             Dim tmpY As Integer = Control.MousePosition.Y - Me.Location.Y
-            Me.Left = Me.Location.X + tmpX - xx
-            Me.Top = Me.Location.Y + tmpY - yy
+            Me.Left = Me.Location.X + tmpX - a
+            Me.Top = Me.Location.Y + tmpY - b
         End If
     End Sub
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
