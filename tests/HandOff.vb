@@ -1,0 +1,95 @@
+''' <summary>
+''' Base of the window tests: the hand-off files sit in Application.StartupPath, the folder of the
+''' test runner, and each test starts and ends with none of them and no open window.
+''' </summary>
+Public MustInherit Class HandOff
+    Implements IDisposable
+
+    Private Shared ReadOnly Names As String() = {"settings.cfg", "web.txt", "web2.txt", "flash.txt", "flash2.txt", "ontop.txt", "state.txt"}
+
+    Protected Sub New()
+        Clean()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Clean()
+    End Sub
+
+    Private Shared Sub Clean()
+        For Each name In Names
+            File.Delete(HandOffPath(name))
+        Next
+    End Sub
+
+    Protected Shared Function HandOffPath(name As String) As String
+        Return Path.Combine(Application.StartupPath, name)
+    End Function
+
+    Protected Shared Sub Write(name As String, text As String)
+        File.WriteAllText(HandOffPath(name), text)
+    End Sub
+
+    ''' <summary>A skin folder outside the startup folder: the lines of its settings file, with
+    ''' image line n naming "/n.png", an image n + 2 pixels wide, and colour lines Black.</summary>
+    Protected Shared Function Skin(fileName As String, lines As IDictionary(Of Integer, String)) As String
+        Dim dir = Path.Combine(Path.GetTempPath(), "skin-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim text(88) As String
+        For i = 0 To 88
+            text(i) = If(lines.ContainsKey(i), lines(i), If(i >= 83, "Black", "/" & i & ".png"))
+            Using bmp As New Bitmap(i + 2, 1)
+                bmp.Save(Path.Combine(dir, i & ".png"))
+            End Using
+        Next
+        File.WriteAllLines(Path.Combine(dir, fileName), text)
+        Return dir
+    End Function
+
+    ''' <summary>The skin line an image was loaded from, by its width.</summary>
+    Protected Shared Function LineOf(img As Image) As Integer
+        Return img.Width - 2
+    End Function
+
+    ''' <summary>The images of each control, kept before a window that disposes itself loses them.</summary>
+    Friend Shared Function Images(form As Form) As Dictionary(Of Control, Image())
+        Dim kept As New Dictionary(Of Control, Image())
+        For Each c As Control In form.Controls
+            kept(c) = {If(TryCast(c, PictureBox)?.Image, Nothing), c.BackgroundImage}
+        Next
+        Return kept
+    End Function
+
+    Protected Shared Sub Pump(milliseconds As Integer)
+        Dim until = Date.Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Date.Now < until
+    End Sub
+
+    ''' <summary>Real pointer input on the X display, through xdotool.</summary>
+    Protected Shared Sub Mouse(ParamArray args As Object())
+        Using p = Process.Start(New ProcessStartInfo("xdotool", String.Join(" ", args)) With {.UseShellExecute = False})
+            p.WaitForExit()
+        End Using
+        Pump(150)
+    End Sub
+
+    ''' <summary>Moves the pointer onto a control, then waits out the double-click time so that
+    ''' the next press there is a click of its own.</summary>
+    Protected Shared Sub MoveTo(c As Control)
+        Dim p = c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2))
+        Mouse("mousemove", p.X, p.Y)
+        Pump(SystemInformation.DoubleClickTime)
+    End Sub
+
+    Protected Shared Function Shown(Of T As {Form, New})() As T
+        Dim f As New T()
+        f.Show()
+        Pump(100)
+        Return f
+    End Function
+End Class
