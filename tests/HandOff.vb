@@ -86,6 +86,15 @@ Public MustInherit Class HandOff
         Pump(SystemInformation.DoubleClickTime)
     End Sub
 
+    ''' <summary>Presses on a control, moves the pointer by (dx, dy) and lets go.</summary>
+    Protected Shared Sub Drag(c As Control, dx As Integer, dy As Integer)
+        MoveTo(c)
+        Dim p = Cursor.Position
+        Mouse("mousedown", 1)
+        Mouse("mousemove", p.X + dx, p.Y + dy)
+        Mouse("mouseup", 1)
+    End Sub
+
     Protected Shared Function Shown(Of T As {Form, New})() As T
         Dim f As New T()
         f.Show()

@@ -5,7 +5,7 @@ Public Class WebPlayerTests
     Inherits HandOff
 
     Public Sub New()
-        Module1.skin_dir = Nothing
+        web.Module1.skin_dir = Nothing
     End Sub
 
     ''' <summary>Form1 as the program makes it, keeping its images when it disposes itself.</summary>
@@ -124,8 +124,8 @@ Public Class WebPlayerTests
     <Fact>
     Public Sub W8_TitleButtonsActAndShowTheirImages()
         Dim f = Shown(Of Form1)()
-        Module1.skin_dir = Skin("config.cfg", New Dictionary(Of Integer, String))
-        f.ListBox2.Items.AddRange(File.ReadAllLines(Path.Combine(Module1.skin_dir, "config.cfg")))
+        web.Module1.skin_dir = Skin("config.cfg", New Dictionary(Of Integer, String))
+        f.ListBox2.Items.AddRange(File.ReadAllLines(Path.Combine(web.Module1.skin_dir, "config.cfg")))
         Try
             MoveTo(f.PictureBox7)
             Assert.Equal(62, LineOf(f.PictureBox7.Image))
@@ -152,7 +152,7 @@ Public Class WebPlayerTests
             Assert.Equal("False", File.ReadAllLines(HandOffPath("settings.cfg"))(0))
         Finally
             Mouse("mouseup", 1)
-            Module1.skin_dir = Nothing
+            web.Module1.skin_dir = Nothing
         End Try
     End Sub
 
@@ -161,11 +161,7 @@ Public Class WebPlayerTests
         Dim f = Shown(Of Form1)()
         For Each handle In {f.PictureBox1, f.PictureBox5}
             Dim start = f.Location
-            MoveTo(handle)
-            Dim p = Cursor.Position
-            Mouse("mousedown", 1)
-            Mouse("mousemove", p.X + 40, p.Y + 30)
-            Mouse("mouseup", 1)
+            Drag(handle, 40, 30)
             Assert.Equal(New Point(start.X + 40, start.Y + 30), f.Location)
         Next
     End Sub

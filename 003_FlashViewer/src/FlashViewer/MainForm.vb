@@ -16,6 +16,8 @@ Public Class MainForm
         AddHandler Me.FormClosing, AddressOf MainForm_FormClosing
         AddHandler DragHandle.MouseMove, AddressOf DragHandle_MouseMove
         AddHandler DragHandle.MouseDown, AddressOf DragHandle_MouseDown
+        AddHandler PictureBox17.MouseMove, AddressOf DragHandle_MouseMove
+        AddHandler PictureBox17.MouseDown, AddressOf PictureBox17_MouseDown
         AddHandler RefreshTimer.Tick, AddressOf RefreshTimer_Tick
     End Sub
 
@@ -191,7 +193,7 @@ Public Class MainForm
         End If
 
         Try
-            Me.PictureBox17.Image = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(2).ToString)
+            Me.PictureBox17.Image = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(4).ToString)
         Catch
         End Try
 
@@ -288,7 +290,29 @@ Public Class MainForm
 
 
     End Sub
+
+    Private Sub DragHandle_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        PictureBox17_MouseDown(sender, e)
+    End Sub
+
+    Private Sub DragHandle_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If MouseButtons = Windows.Forms.MouseButtons.Left Then
+            Me.Left = MousePosition.X - AppValues.RetryCount
+            Me.Top = MousePosition.Y - AppValues.MaxAttempts
+        End If
+    End Sub
 #End Region
+
+    Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+        Dim myWriter As New System.IO.StreamWriter(Application.StartupPath & "\ontop.txt", False)
+        myWriter.WriteLine(Me.TopMost)
+        myWriter.Close()
+    End Sub
+
+    Private Sub RefreshTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+        keybd_event(VK_CONTROL, 0, KEYEVENTF_EXITMODE, 0)
+        keybd_event(VK_CONTROL, 0, KEYEVENTF_EXITMODE Or KEYEVENTF_KEYUP, 0)
+    End Sub
 
 
 End Class

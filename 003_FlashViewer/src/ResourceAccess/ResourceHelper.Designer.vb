@@ -39,5 +39,68 @@ Namespace ResourceAccess
                 resourceCulture = value
             End Set
         End Property
+
+        Friend ReadOnly Property dt() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("dt", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property du() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("du", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property dv() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("dv", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property dy() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("dy", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property dq() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("dq", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property dn() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("dn", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property dm() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("dm", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property dp() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("dp", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property eb() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("eb", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
