@@ -72,35 +72,39 @@ Partial Public Class MachineInfoForm
         If (Core.AppSettings.IsConnected = True) Then
             TextBox4.Text = ""
             Try
-                If Form1.TvwIcons.SelectedNode.Name = "" Then
+                If MediaPlayers.MediaPlayerForm.TreeView2.SelectedNode.Name = "" Then
                     Exit Sub
                 End If
             Catch
                 Exit Sub
             End Try
             Try
-                TextBox8.Text = Form1.TvwIcons.SelectedNode.Parent.Text.ToString
+                TextBox8.Text = MediaPlayers.MediaPlayerForm.TreeView2.SelectedNode.Parent.Text.ToString
             Catch
                 Exit Sub
             End Try
-            TextBox5.Text = Form1.TvwIcons.SelectedNode.Text.ToString
+            TextBox5.Text = MediaPlayers.MediaPlayerForm.TreeView2.SelectedNode.Text.ToString
         End If
         If (Core.AppSettings.IsConnected = False) Then
             TextBox4.Text = ""
             Try
-                If Form1.TrEn.SelectedNode.Name = "" Then
+                If MediaPlayers.MediaPlayerForm.CategoryTree.SelectedNode.Name = "" Then
                     Exit Sub
                 End If
             Catch
                 Exit Sub
             End Try
             Try
-                TextBox8.Text = Form1.TrEn.SelectedNode.Parent.Text.ToString
+                TextBox8.Text = MediaPlayers.MediaPlayerForm.CategoryTree.SelectedNode.Parent.Text.ToString
             Catch
                 Exit Sub
             End Try
-            TextBox5.Text = Form1.TrEn.SelectedNode.Text.ToString
+            TextBox5.Text = MediaPlayers.MediaPlayerForm.CategoryTree.SelectedNode.Text.ToString
         End If
+    End Sub
+
+    Private Sub RefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form3_Load(sender, e)
     End Sub
 
     Private Sub SiteLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SiteLink.LinkClicked

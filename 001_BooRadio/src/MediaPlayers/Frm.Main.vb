@@ -31,6 +31,11 @@ Public Class MediaPlayerForm
     End Sub
 
 
+    Private Sub gp(ByVal sender As Object, ByVal e As System.EventArgs)
+        Player.URL = CategoryTree.SelectedNode.Name
+    End Sub
+
+
     Public Function XorTransform(ByVal key As String, ByVal x As String)
 
         On Error Resume Next
