@@ -1,11 +1,8 @@
+' Stand-in for the Flash ActiveX control, a renderer that can't be had here: a plain control that
+' keeps the movie and settings the forms hand it. Mono's AxHost can't make a handle, so it is no AxHost.
 Imports System.ComponentModel
 
 Namespace AxShockwaveFlashObjects
-    ''' <summary>
-    ''' Stand-in for the Flash ActiveX control, a renderer that can't be had here: a plain control that
-    ''' keeps the movie and settings the forms hand it. Mono's AxHost can't make a handle, so it is no
-    ''' AxHost.
-    ''' </summary>
     Public Class AxShockwaveFlash
         Inherits Control
         Implements ISupportInitialize

@@ -1,9 +1,7 @@
+' Stand-in for the Windows Media Player ActiveX control, a media renderer that can't be had here: a
+' plain control that keeps the address it is handed to play. Mono's AxHost can't make a handle, so it
+' is no AxHost.
 Namespace AxWMPLib
-    ''' <summary>
-    ''' Stand-in for the Windows Media Player ActiveX control, a media renderer that can't be had here: a
-    ''' plain control that keeps the address it is handed to play. Mono's AxHost can't make a handle, so
-    ''' it is no AxHost.
-    ''' </summary>
     Public Class AxWindowsMediaPlayer
         Inherits Control
 

@@ -1,11 +1,8 @@
+' Stand-in for COM's GetObject with Windows' WMI service behind it, which this machine has not. Found
+' before Microsoft.VisualBasic's GetObject, it hands back a service whose ExecQuery answers with this
+' machine's board: its serial number from the firmware where it can be read, else the machine id.
 Imports System.IO
 
-''' <summary>
-''' Stand-in for COM's GetObject with Windows' WMI service behind it, which this machine has not. Found
-''' before Microsoft.VisualBasic's GetObject, it hands back a service whose ExecQuery answers with
-''' this machine's board: its serial number from the firmware where it can be read, else the
-''' machine id.
-''' </summary>
 Public Module Wmi
     Public Function GetObject(ByVal PathName As String) As Object
         Return New WmiService()
