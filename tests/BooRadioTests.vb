@@ -43,16 +43,7 @@ Public Class BooRadioTests
 
     <Fact>
     Public Sub B1_StartShowsTheMainWindowWithItsControlsAndThePlayer()
-        Using app = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Application.StartupPath, "BooRadio.exe") & """") With {.UseShellExecute = False})
-            Try
-                Using find = Process.Start(New ProcessStartInfo("xdotool", "search --sync --onlyvisible --name """"") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    Assert.True(find.WaitForExit(30000), "the start shows no window")
-                End Using
-                Assert.False(app.HasExited)
-            Finally
-                app.Kill()
-            End Try
-        End Using
+        AssertStartShows("BooRadio.exe", "--onlyvisible --name """"")
         Dim f = MainWindow()
         AssertDeclaredControls(f)
         Assert.IsType(Of AxWMPLib.AxWindowsMediaPlayer)(f.Player)

@@ -86,8 +86,7 @@ Public Class FlashFormTests
             Mouse("mousedown", 1)
             Assert.Equal(8, LineOf(f.PictureBox2.Image))
             Mouse("mouseup", 1)
-            ' Xvfb has no window manager to iconify the window: the state asked for is Mono's field.
-            Assert.Equal(FormWindowState.Minimized, CType(GetType(Form).GetField("window_state", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), FormWindowState))
+            Assert.Equal(FormWindowState.Minimized, AskedState(f))
             MoveTo(f.PictureBox4)
             Assert.Equal(6, LineOf(f.PictureBox2.Image))
             Assert.Equal(16, LineOf(f.PictureBox4.Image))
@@ -101,11 +100,7 @@ Public Class FlashFormTests
     <Fact>
     Public Sub G7_DragMovesTheWindowAndTheBordersResizeIt()
         Dim f = Shown(Of flash.Form1)()
-        For Each handle In {f.PictureBox1, f.PictureBox5}
-            Dim start = f.Location
-            Drag(handle, 40, 30)
-            Assert.Equal(New Point(start.X + 40, start.Y + 30), f.Location)
-        Next
+        AssertDragMoves(f, f.PictureBox1, f.PictureBox5)
         Dim right = f.Label1.PointToScreen(Point.Empty).X
         Drag(f.Label1, 30, 0)
         Assert.Equal(right + 30 - f.Left, f.Width)

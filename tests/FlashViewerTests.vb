@@ -99,11 +99,7 @@ Public Class FlashViewerTests
     <Fact>
     Public Sub F7_DraggingTheTopStripOrTheTitleImageMovesTheWindow()
         Dim f = Shown(Of MainForm)()
-        For Each handle In {f.DragHandle, f.PictureBox17}
-            Dim start = f.Location
-            Drag(handle, 40, 30)
-            Assert.Equal(New Point(start.X + 40, start.Y + 30), f.Location)
-        Next
+        AssertDragMoves(f, f.DragHandle, f.PictureBox17)
     End Sub
 
     <Fact>

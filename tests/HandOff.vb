@@ -95,6 +95,36 @@ Public MustInherit Class HandOff
         Mouse("mouseup", 1)
     End Sub
 
+    ''' <summary>Dragging each grip by (40, 30) moves the window as far.</summary>
+    Protected Shared Sub AssertDragMoves(f As Form, ParamArray grips As Control())
+        For Each grip In grips
+            Dim start = f.Location
+            Drag(grip, 40, 30)
+            Assert.Equal(New Point(start.X + 40, start.Y + 30), f.Location)
+        Next
+    End Sub
+
+    ''' <summary>The window state last asked for: Xvfb has no window manager to iconify a window, so
+    ''' the state Mono reports stays Normal.</summary>
+    Protected Shared Function AskedState(f As Form) As FormWindowState
+        Return CType(GetType(Form).GetField("window_state", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), FormWindowState)
+    End Function
+
+    ''' <summary>Starts a part's exe from the startup folder and waits until xdotool, searching
+    ''' with the given arguments, finds its window.</summary>
+    Protected Shared Sub AssertStartShows(exe As String, search As String)
+        Using app = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Application.StartupPath, exe) & """") With {.UseShellExecute = False})
+            Try
+                Using find = Process.Start(New ProcessStartInfo("xdotool", "search --sync " & search) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    Assert.True(find.WaitForExit(30000), "the start shows no window")
+                End Using
+                Assert.False(app.HasExited)
+            Finally
+                app.Kill()
+            End Try
+        End Using
+    End Sub
+
     Protected Shared Function Shown(Of T As {Form, New})() As T
         Dim f As New T()
         f.Show()

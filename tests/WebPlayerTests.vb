@@ -21,16 +21,7 @@ Public Class WebPlayerTests
 
     <Fact>
     Public Sub W1_StartShowsTheWindowOnTopWithItsBuiltInImages()
-        Dim exe = Path.Combine(Application.StartupPath, "web.exe")
-        Using app = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
-            Try
-                Using find = Process.Start(New ProcessStartInfo("xdotool", "search --sync --name ""BriviRo I Player""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    Assert.True(find.WaitForExit(30000), "the start shows no window")
-                End Using
-            Finally
-                app.Kill()
-            End Try
-        End Using
+        AssertStartShows("web.exe", "--name ""BriviRo I Player""")
         Dim f = Shown(Of Form1)()
         Assert.True(f.TopMost)
         Assert.Equal(FormBorderStyle.None, f.FormBorderStyle)
@@ -143,8 +134,7 @@ Public Class WebPlayerTests
             Assert.Equal(8, LineOf(f.PictureBox2.Image))
             Mouse("mouseup", 1)
             Assert.Equal(7, LineOf(f.PictureBox2.Image))
-            ' Xvfb has no window manager to iconify the window: the state asked for is Mono's field.
-            Assert.Equal(FormWindowState.Minimized, CType(GetType(Form).GetField("window_state", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), FormWindowState))
+            Assert.Equal(FormWindowState.Minimized, AskedState(f))
             MoveTo(f.PictureBox4)
             Assert.Equal(16, LineOf(f.PictureBox4.Image))
             Mouse("click", 1)
@@ -159,11 +149,7 @@ Public Class WebPlayerTests
     <Fact>
     Public Sub W9_DraggingTheTitleImageOrTopStripMovesTheWindow()
         Dim f = Shown(Of Form1)()
-        For Each handle In {f.PictureBox1, f.PictureBox5}
-            Dim start = f.Location
-            Drag(handle, 40, 30)
-            Assert.Equal(New Point(start.X + 40, start.Y + 30), f.Location)
-        Next
+        AssertDragMoves(f, f.PictureBox1, f.PictureBox5)
     End Sub
 
     <Fact>
