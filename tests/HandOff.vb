@@ -6,6 +6,7 @@ Public MustInherit Class HandOff
     Implements IDisposable
 
     Private Shared ReadOnly Names As String() = {"settings.cfg", "web.txt", "web2.txt", "flash.txt", "flash2.txt", "ontop.txt", "state.txt"}
+    Private ReadOnly Skins As New List(Of String)
 
     Protected Sub New()
         Clean()
@@ -16,6 +17,7 @@ Public MustInherit Class HandOff
             f.Dispose()
         Next
         Clean()
+        Skins.ForEach(Sub(dir) Directory.Delete(dir, True))
     End Sub
 
     Private Shared Sub Clean()
@@ -34,9 +36,10 @@ Public MustInherit Class HandOff
 
     ''' <summary>A skin folder outside the startup folder: the lines of its settings file, with
     ''' image line n naming "/n.png", an image n + 2 pixels wide, and colour lines Black.</summary>
-    Protected Shared Function Skin(fileName As String, lines As IDictionary(Of Integer, String)) As String
+    Protected Function Skin(fileName As String, lines As IDictionary(Of Integer, String)) As String
         Dim dir = Path.Combine(Path.GetTempPath(), "skin-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
+        Skins.Add(dir)
         Dim text(88) As String
         For i = 0 To 88
             text(i) = If(lines.ContainsKey(i), lines(i), If(i >= 83, "Black", "/" & i & ".png"))
