@@ -49,6 +49,12 @@ Public Class BooRadioTests
         Assert.IsType(Of AxWMPLib.AxWindowsMediaPlayer)(f.Player)
     End Sub
 
+    <Fact>
+    Public Sub B9_DraggingThePreviewPictureMovesTheMainWindow()
+        Dim f = MainWindow()
+        AssertDragMoves(f, f.PreviewPictureBox)
+    End Sub
+
     <Theory>
     <InlineData(False, False)>
     <InlineData(True, False)>

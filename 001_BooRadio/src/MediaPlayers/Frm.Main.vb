@@ -23,6 +23,13 @@ Public Class MediaPlayerForm
         AppSettings.MouseOffsetY = Control.MousePosition.Y - Location.Y
     End Sub
 
+    Private Sub PreviewPictureBox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PreviewPictureBox.MouseMove
+        If Control.MouseButtons = Windows.Forms.MouseButtons.Left Then
+            Left = Control.MousePosition.X - AppSettings.MouseOffsetX
+            Top = Control.MousePosition.Y - AppSettings.MouseOffsetY
+        End If
+    End Sub
+
 
     Public Sub HandleTreeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CategoryTree.KeyDown
         If (Not CategoryTree.SelectedNode.Level = 0 Or AppSettings.AllowRootEdit Or AppSettings.AllowEnterKey) AndAlso e.KeyData = Keys.Return Then
