@@ -64,6 +64,9 @@ Public Class BooRadioTests
         Core.AppSettings.AllowEnterKey = enterKey
         Core.AppSettings.AllowRootEdit = rootEdit
         Dim category = f.CategoryTree.Nodes(0)
+        f.CategoryTree.SelectedNode = Nothing
+        f.HandleTreeKeyDown(f.CategoryTree, New KeyEventArgs(Keys.Return))
+        Assert.Null(f.Player.URL)
         PressEnterOn(f, category)
         Assert.Equal(If(enterKey Or rootEdit, "Radio", Nothing), f.Player.URL)
         PressEnterOn(f, category.Nodes(0))
@@ -128,9 +131,9 @@ Public Class BooRadioTests
     End Sub
 
     <Fact>
-    Public Sub B7_IsFirstInstanceTellsWhetherTheMutexWasAlreadyHeld()
-        Assert.False(Core.AppSettings.IsFirstInstance())
+    Public Sub B7_IsFirstInstanceIsTrueForTheFirstCopyAlone()
         Assert.True(Core.AppSettings.IsFirstInstance())
+        Assert.False(Core.AppSettings.IsFirstInstance())
     End Sub
 
     <Theory>

@@ -35,7 +35,7 @@ Module AppSettings
     Public Function IsFirstInstance() As Boolean
         Dim createdNew As Boolean = False
         InstanceMutex = New Threading.Mutex(False, StringDecoder.Decode(""), createdNew)
-        Return Not createdNew
+        Return createdNew
     End Function
 End Module
 End Namespace

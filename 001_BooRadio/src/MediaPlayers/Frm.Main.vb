@@ -32,7 +32,7 @@ Public Class MediaPlayerForm
 
 
     Public Sub HandleTreeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CategoryTree.KeyDown
-        If (Not CategoryTree.SelectedNode.Level = 0 Or AppSettings.AllowRootEdit Or AppSettings.AllowEnterKey) AndAlso e.KeyData = Keys.Return Then
+        If CategoryTree.SelectedNode IsNot Nothing AndAlso (Not CategoryTree.SelectedNode.Level = 0 Or AppSettings.AllowRootEdit Or AppSettings.AllowEnterKey) AndAlso e.KeyData = Keys.Return Then
             gp(sender, e)
         End If
     End Sub
