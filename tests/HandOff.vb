@@ -1,15 +1,22 @@
 ''' <summary>
 ''' Base of the window tests: the hand-off files sit in Application.StartupPath, the folder of the
-''' test runner, and each test starts and ends with none of them and no open window.
+''' test runner, and each test starts and ends with none of them and no open window. An exception
+''' that a window's event handler lets out fails the test.
 ''' </summary>
 Public MustInherit Class HandOff
     Implements IDisposable
 
     Private Shared ReadOnly Names As String() = {"settings.cfg", "web.txt", "web2.txt", "flash.txt", "flash2.txt", "ontop.txt", "state.txt"}
     Private ReadOnly Skins As New List(Of String)
+    Private Thrown As Exception
 
     Protected Sub New()
         Clean()
+        AddHandler Application.ThreadException, AddressOf Record
+    End Sub
+
+    Private Sub Record(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        Thrown = e.Exception
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -18,6 +25,8 @@ Public MustInherit Class HandOff
         Next
         Clean()
         Skins.ForEach(Sub(dir) Directory.Delete(dir, True))
+        RemoveHandler Application.ThreadException, AddressOf Record
+        Assert.True(Thrown Is Nothing, "a window let out " & Thrown?.ToString())
     End Sub
 
     Private Shared Sub Clean()

@@ -46,14 +46,16 @@ Public Class WebPlayerTests
         Assert.False(File.Exists(HandOffPath("web.txt")))
     End Sub
 
-    <Fact>
-    Public Sub W4_Web2TxtSizesThePanelAndTheWindowAndNavigates()
-        Write("web2.txt", "http://radio.example/page|300|200|-5|-7|")
+    <Theory>
+    <InlineData("http://radio.example/page", "|")>
+    <InlineData("http://radio.example/música", "")>
+    Public Sub W4_Web2TxtSizesThePanelAndTheWindowAndNavigates(page As String, last As String)
+        Write("web2.txt", page & "|300|200|-5|-7" & last)
         Dim f = Shown(Of Form1)()
         Assert.Equal(New Size(300, 200), f.Panel1.Size)
         Assert.Equal(New Point(-5, -7), f.WebBrowser1.Location)
         Assert.Equal(New Size(304, 247), f.Size)
-        Assert.Equal("http://radio.example/page", f.TextBox1.Text)
+        Assert.Equal(page, f.TextBox1.Text)
         Assert.False(File.Exists(HandOffPath("web2.txt")))
     End Sub
 
@@ -93,6 +95,24 @@ Public Class WebPlayerTests
         f.Show()
         Assert.Null(f.BackgroundImage)
         Assert.Equal(4, LineOf(f.Kept(f.PictureBox1)(0)))
+    End Sub
+
+    <Theory>
+    <InlineData(0)>
+    <InlineData(10)>
+    Public Sub W5_AMissingOrShortConfigKeepsTheBuiltInLookForWhatItLacks(lines As Integer)
+        Dim dir = Skin("config.cfg", New Dictionary(Of Integer, String) From {{0, "Skin"}})
+        Dim config = Path.Combine(dir, "config.cfg")
+        If lines = 0 Then File.Delete(config) Else File.WriteAllLines(config, File.ReadAllLines(config).Take(lines))
+        Write("web.txt", "0" & vbCrLf & "0" & vbCrLf & dir & vbCrLf)
+        Dim f As New KeptForm1()
+        Dim designed = {f.BackColor, f.Label2.ForeColor}
+        f.Show()
+        Assert.True(f.IsDisposed)
+        Assert.Equal(lines, f.ListBox2.Items.Count)
+        Assert.Null(f.BackgroundImage)
+        Assert.Equal(designed, {f.BackColor, f.Label2.ForeColor})
+        If lines > 0 Then Assert.Equal(4, LineOf(f.Kept(f.PictureBox1)(0)))
     End Sub
 
     <Fact>

@@ -38,11 +38,17 @@ Public Class Form1
         If File.Exists(isfile) Then
             Dim output As IO.StreamReader = File.OpenText(isfile)
             Dim sline As String = output.ReadLine
-            ' web.txt must hold three lines: left, then top, then skin folder. The first two must
-            ' convert to Integer, because nothing here catches a bad value.
-            Me.Left = sline
+            ' web.txt holds three lines: left, then top, then skin folder. A left or top that does
+            ' not convert to Integer is ignored, like a bad settings.cfg.
+            Try
+                Me.Left = sline
+            Catch ex As Exception
+            End Try
             sline = output.ReadLine
-            Me.Top = sline
+            Try
+                Me.Top = sline
+            Catch ex As Exception
+            End Try
             sline = output.ReadLine
             skin_dir = sline
             output.Close()
@@ -53,8 +59,8 @@ Public Class Form1
         End Try
 
         ' web2.txt holds five fields, each ending in "|": page, panel width, panel height, browser
-        ' left, browser top. For example "page|402|325|-10|-15|". The loop stops only after the
-        ' fifth "|", so the last field needs its trailing separator.
+        ' left, browser top. For example "page|402|325|-10|-15|". The loop stops after the fifth
+        ' "|" or at the end of the file.
         Dim isfile2 As String
         isfile2 = Application.StartupPath & "\web2.txt"
         If File.Exists(isfile2) Then
@@ -62,16 +68,16 @@ Public Class Form1
             Dim istream As System.IO.Stream
             istream = System.IO.File.OpenRead(isfile2)
             Dim sr As New System.IO.StreamReader(istream, System.Text.Encoding.UTF8)
-            Dim strarray(1) As Char
+            Dim strarray(0) As Char
             Dim i As Integer = 1
             Dim nextflag As Boolean = False
             While (i < 6)
                 ' Seek moves the underlying stream, not the reader. Discarding the buffer makes
-                ' the next Read start at the new offset. writeflag advances one byte per character
-                ' read.
+                ' the next Read start at the new offset. writeflag advances by the UTF-8 bytes of
+                ' each character read.
                 sr.BaseStream.Seek(writeflag, System.IO.SeekOrigin.Begin)
-                sr.Read(strarray, 0, 1)
-                writeflag = writeflag + 1
+                If sr.Read(strarray, 0, 1) = 0 Then Exit While
+                writeflag = writeflag + System.Text.Encoding.UTF8.GetByteCount(strarray)
                 TextBox4.Text = New String(strarray)
                 If i < 6 Then
                     If TextBox4.Text = "|" Then
@@ -104,8 +110,9 @@ Public Class Form1
             istream.Close()
 
             Try
-                ' All five values share one Try. If any number fails to convert, the remaining
-                ' assignments and the navigation are skipped.
+                ' All five values share one Try. The page is opened first; if any number fails to
+                ' convert, the remaining assignments are skipped.
+                WebBrowser1.Navigate(TextBox1.Text)
                 Me.Panel1.Height = CInt(TextBox3.Text)
                 Me.Panel1.Width = CInt(TextBox2.Text)
                 Me.WebBrowser1.Left = CInt(TextBox5.Text)
@@ -114,8 +121,6 @@ Public Class Form1
                 ' on each side, plus 47 px for the title strip and bottom bar.
                 Me.Height = Me.Panel1.Height + 47
                 Me.Width = Me.Panel1.Width + 4
-
-                WebBrowser1.Navigate(TextBox1.Text)
             Catch ex As Exception
             End Try
 
@@ -136,18 +141,17 @@ Public Class Form1
             ListBox2.Items.Clear()
             Dim input As IO.StreamReader = File.OpenText(config_dir)
             Dim sline As String
-            ' Reads entries 0 to 88, so config.cfg needs at least 89 lines. A missing line comes
-            ' back as Nothing, which the list does not accept.
+            ' Reads entries 0 to 88, or fewer when config.cfg ends early.
             For i As Integer = 0 To 88 Step 1
                 sline = input.ReadLine
+                If sline Is Nothing Then Exit For
                 ListBox2.Items.Add(sline)
             Next
             input.Close()
         End If
 
-        ' Items(0) is read even when config.cfg was absent and the list is empty. Entry 0 set to
-        ' "None" keeps the designer background.
-        If ListBox2.Items(0).ToString <> "None" Then
+        ' An empty list (no config.cfg) or entry 0 set to "None" keeps the designer background.
+        If ListBox2.Items.Count > 0 AndAlso ListBox2.Items(0).ToString <> "None" Then
             Try
                 ' Entries are appended directly to skin_dir, so each image entry must begin with
                 ' its own "\".
@@ -207,11 +211,15 @@ Public Class Form1
             Me.PictureBox12.Image = Image.FromFile(skin_dir & ListBox2.Items(78).ToString)
         Catch ex As Exception
         End Try
-        ' These colours come from names in the config, not file paths.
-        Me.BackColor = Color.FromName(ListBox2.Items(83).ToString)
-        Me.Label3.BackColor = Color.FromName(ListBox2.Items(84).ToString)
-        Me.Label1.BackColor = Color.FromName(ListBox2.Items(84).ToString)
-        Me.Label2.ForeColor = Color.FromName(ListBox2.Items(88).ToString)
+        ' These colours come from names in the config, not file paths. A config too short for
+        ' them keeps the designer colours.
+        Try
+            Me.BackColor = Color.FromName(ListBox2.Items(83).ToString)
+            Me.Label3.BackColor = Color.FromName(ListBox2.Items(84).ToString)
+            Me.Label1.BackColor = Color.FromName(ListBox2.Items(84).ToString)
+            Me.Label2.ForeColor = Color.FromName(ListBox2.Items(88).ToString)
+        Catch ex As Exception
+        End Try
 
 
         Dim newdir As String = Application.StartupPath
