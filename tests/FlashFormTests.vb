@@ -25,20 +25,25 @@ Public Class FlashFormTests
         Assert.False(File.Exists(HandOffPath("settings.cfg")))
     End Sub
 
-    <Fact>
-    Public Sub G2_FlashTxtPlacesTheWindow()
-        Write("flash.txt", "123" & vbCrLf & "45" & vbCrLf)
+    <Theory>
+    <InlineData("123")>
+    <InlineData("left")>
+    Public Sub G2_FlashTxtPlacesTheWindowAndALeftThatIsNoNumberIsIgnored(left As String)
+        Write("flash.txt", left & vbCrLf & "45" & vbCrLf)
         Dim f = Shown(Of flash.Form1)()
-        Assert.Equal(New Point(123, 45), f.Location)
+        Assert.Equal(45, f.Top)
+        If left = "123" Then Assert.Equal(123, f.Left)
         Assert.False(File.Exists(HandOffPath("flash.txt")))
     End Sub
 
-    <Fact>
-    Public Sub G3_Flash2TxtSizesTheWindowAndSetsTheMovie()
-        Write("flash2.txt", "movie.swf|a=1|400|300|")
+    <Theory>
+    <InlineData("movie.swf", "|")>
+    <InlineData("música.swf", "")>
+    Public Sub G3_Flash2TxtSizesTheWindowAndSetsTheMovie(movie As String, last As String)
+        Write("flash2.txt", movie & "|a=1|400|300" & last)
         Dim f = Shown(Of flash.Form1)()
         Assert.Equal(New Size(404, 326), f.Size)
-        Assert.Equal("movie.swf", f.AxShockwaveFlash1.Movie)
+        Assert.Equal(movie, f.AxShockwaveFlash1.Movie)
         Assert.Equal("a=1", f.AxShockwaveFlash1.FlashVars)
         Assert.False(File.Exists(HandOffPath("flash2.txt")))
     End Sub
@@ -56,6 +61,23 @@ Public Class FlashFormTests
         Assert.Equal(Color.Red, f.BackColor)
         Assert.Equal(Color.Blue, f.Label1.BackColor)
         Assert.Equal(Color.Blue, f.Label3.BackColor)
+    End Sub
+
+    <Theory>
+    <InlineData(0)>
+    <InlineData(10)>
+    Public Sub G4_AMissingOrShortConfigKeepsTheBuiltInLookForWhatItLacks(lines As Integer)
+        Dim dir = Skin("config.cfg", New Dictionary(Of Integer, String))
+        Dim config = Path.Combine(dir, "config.cfg")
+        If lines = 0 Then File.Delete(config) Else File.WriteAllLines(config, File.ReadAllLines(config).Take(lines))
+        Write("flash.txt", "0" & vbCrLf & "0" & vbCrLf & dir & vbCrLf)
+        Dim f As New KeptForm1()
+        Dim designed = f.BackColor
+        f.Show()
+        Assert.True(f.IsDisposed)
+        Assert.Equal(lines, f.ListBox2.Items.Count)
+        Assert.Equal(designed, f.BackColor)
+        If lines > 0 Then Assert.Equal(4, LineOf(f.Kept(f.PictureBox1)(0)))
     End Sub
 
     <Fact>

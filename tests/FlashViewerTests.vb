@@ -35,20 +35,25 @@ Public Class FlashViewerTests
         Assert.False(File.Exists(HandOffPath("ontop.txt")))
     End Sub
 
-    <Fact>
-    Public Sub F3_StateTxtPlacesTheWindow()
-        Write("state.txt", "123" & vbCrLf & "45" & vbCrLf)
+    <Theory>
+    <InlineData("123")>
+    <InlineData("left")>
+    Public Sub F3_StateTxtPlacesTheWindowAndALeftThatIsNoNumberIsIgnored(left As String)
+        Write("state.txt", left & vbCrLf & "45" & vbCrLf)
         Dim f = Shown(Of MainForm)()
-        Assert.Equal(New Point(123, 45), f.Location)
+        Assert.Equal(45, f.Top)
+        If left = "123" Then Assert.Equal(123, f.Left)
         Assert.False(File.Exists(HandOffPath("state.txt")))
     End Sub
 
-    <Fact>
-    Public Sub F4_FlashTxtSizesTheWindowAndHandsOnTheMovie()
-        Write("flash.txt", "movie.swf|1" & vbCr & "a=1" & vbCr & "400" & vbCr & "300" & vbCr)
+    <Theory>
+    <InlineData("movie.swf|1", vbCr)>
+    <InlineData("música.swf", "")>
+    Public Sub F4_FlashTxtSizesTheWindowAndHandsOnTheMovie(movie As String, last As String)
+        Write("flash.txt", movie & vbCr & "a=1" & vbCr & "400" & vbCr & "300" & last)
         Dim f = Shown(Of MainForm)()
         Assert.Equal(New Size(404, 326), f.Size)
-        Assert.Equal("movie.swf|1", f.FlashPlayer.Movie)
+        Assert.Equal(movie, f.FlashPlayer.Movie)
         Assert.Equal("a=1", f.FlashPlayer.FlashVars)
         Assert.False(File.Exists(HandOffPath("flash.txt")))
     End Sub
@@ -63,6 +68,18 @@ Public Class FlashViewerTests
         Assert.Equal(Color.Red, f.BackColor)
         Assert.Equal(Color.Blue, f.LeftBorder.BackColor)
         Assert.Equal(Color.Blue, f.Label3.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub F5_AMissingTestTxtKeepsTheBuiltInLook()
+        Dim dir = Skin("test.txt", New Dictionary(Of Integer, String))
+        File.Delete(Path.Combine(dir, "test.txt"))
+        Write("state.txt", "0" & vbCrLf & "0" & vbCrLf & dir & vbCrLf)
+        Dim f As New MainForm()
+        Dim designed = f.BackColor
+        f.Show()
+        Assert.Empty(f.FileListBox.Items)
+        Assert.Equal(designed, f.BackColor)
     End Sub
 
     <Theory>

@@ -69,9 +69,15 @@ Public Class MainForm
             myoReader2 = System.IO.File.OpenText(myPath2)
 
             myinfo2 = myoReader2.ReadLine
-            Me.Left = CInt(myinfo2)
+            Try
+                Me.Left = CInt(myinfo2)
+            Catch
+            End Try
             myinfo2 = myoReader2.ReadLine
-            Me.Top = CInt(myinfo2)
+            Try
+                Me.Top = CInt(myinfo2)
+            Catch
+            End Try
             myinfo2 = myoReader2.ReadLine
             AppValues.DisplayName = myinfo2
             myoReader2.Close()
@@ -84,7 +90,7 @@ Public Class MainForm
 
         Dim myPath3 As String = Application.StartupPath & "\flash.txt"
         If System.IO.File.Exists(myPath3) = True Then
-            Dim buffer As Char() = New Char(1) {}
+            Dim buffer As Char() = New Char(0) {}
             Dim sr As New System.IO.StreamReader(myPath3, System.Text.Encoding.UTF8)
 
             Dim loop3 As Integer = 1
@@ -95,9 +101,9 @@ Public Class MainForm
 
                 sr.BaseStream.Seek(nu3, System.IO.SeekOrigin.Begin)
 
-                sr.Read(buffer, 0, 1)
+                If sr.Read(buffer, 0, 1) = 0 Then Exit Do
 
-                nu3 = nu3 + 1
+                nu3 = nu3 + System.Text.Encoding.UTF8.GetByteCount(buffer)
 
                 Me.TextBox5.Text = New String(buffer)
 
@@ -142,10 +148,10 @@ Public Class MainForm
             Loop
             sr.Close()
             Try
-                Me.Height = Me.TextBox4.Text + 26
-                Me.Width = Me.TextBox3.Text + 4
                 Me.FlashPlayer.Movie = Me.MovieUrlBox.Text
                 Me.FlashPlayer.FlashVars = Me.TextBox2.Text
+                Me.Height = Me.TextBox4.Text + 26
+                Me.Width = Me.TextBox3.Text + 4
             Catch
             End Try
 
@@ -172,7 +178,7 @@ Public Class MainForm
             Do
 
                 EFX = sr.ReadLine
-
+                If EFX Is Nothing Then Exit Do
                 Me.FileListBox.Items.Add(EFX)
                 ng += 1
             Loop While ng <= 88
@@ -184,7 +190,7 @@ Public Class MainForm
         'Esta parte del código especifica en que elemento de la ruta se encuentra la ruta del archivo
         'y en el next code se completa la ruta añadiendo el nombre del archivo obtenido de test.txt
         'Ej: C:\tema\fondo.jpg
-        If Me.FileListBox.Items(0).ToString <> "" Then
+        If Me.FileListBox.Items.Count > 0 AndAlso Me.FileListBox.Items(0).ToString <> "" Then
             Try
                 Me.BackgroundImage = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(82).ToString)
             Catch
@@ -240,11 +246,14 @@ Public Class MainForm
 
         Catch
         End Try
-        Me.BackColor = System.Drawing.Color.FromName(Me.FileListBox.Items(83).ToString)
+        Try
+            Me.BackColor = System.Drawing.Color.FromName(Me.FileListBox.Items(83).ToString)
 
 
-        Me.LeftBorder.BackColor = Color.FromName(Me.FileListBox.Items(84).ToString)
-        Me.Label3.BackColor = Color.FromName(Me.FileListBox.Items(84).ToString)
+            Me.LeftBorder.BackColor = Color.FromName(Me.FileListBox.Items(84).ToString)
+            Me.Label3.BackColor = Color.FromName(Me.FileListBox.Items(84).ToString)
+        Catch
+        End Try
 
         Dim dir As New IO.DirectoryInfo(Application.StartupPath)
         Dim upperbound2 As Integer

@@ -44,17 +44,23 @@ Public Class Form1
         Dim Rfile_1 As String
         Rfile_1 = Application.StartupPath & "\flash.txt"
 
-        ' flash.txt lines are left, top and the skin folder. The first two must be integers, and
-        ' this block has no Try.
+        ' flash.txt lines are left, top and the skin folder. A left or top that is not an integer
+        ' is ignored, like a bad settings.cfg.
         If File.Exists(Rfile_1) Then
             Dim file_read As System.IO.StreamReader
             Dim fileread As String
             file_read = File.OpenText(Rfile_1)
             fileread = file_read.ReadLine
-            Me.Left = CInt(fileread)
+            Try
+                Me.Left = CInt(fileread)
+            Catch
+            End Try
 
             fileread = file_read.ReadLine
-            Me.Top = CInt(fileread)
+            Try
+                Me.Top = CInt(fileread)
+            Catch
+            End Try
 
             fileread = file_read.ReadLine
             skin_dir = fileread
@@ -76,7 +82,7 @@ Public Class Form1
 
 
             Dim s As System.IO.Stream
-            Dim buf(1) As Char
+            Dim buf(0) As Char
 
             Dim file_read As System.IO.StreamReader
             s = File.OpenRead(Rfile_2)
@@ -87,15 +93,16 @@ Public Class Form1
 
 
             ' flash2.txt holds four fields, each ended by "|": movie, FlashVars, width, height,
-            ' for example "a.swf|x=1|400|300|". The loop ends only after the fourth "|".
+            ' for example "a.swf|x=1|400|300|". The loop ends after the fourth "|" or at the end
+            ' of the file.
             i = 1
             check = False
             Do Until i >= 5
-                ' Each step seeks the base stream to byte offset i2, so the fields are read as
-                ' single-byte text.
+                ' Each step seeks the base stream to byte offset i2, which advances by the UTF-8
+                ' bytes of each character read.
                 file_read.BaseStream.Seek(i2, SeekOrigin.Begin)
-                file_read.Read(buf, 0, 1)
-                i2 += 1
+                If file_read.Read(buf, 0, 1) = 0 Then Exit Do
+                i2 += Encoding.UTF8.GetByteCount(buf)
 
                 TextBox5.Text = New String(buf)
                 If i < 5 Then
@@ -134,12 +141,12 @@ Public Class Form1
             Try
                 ' The Flash control sits at (2,20) in a 406x350 client, sized 402x324 and anchored
                 ' on all sides, so the window adds 4 horizontally and 26 vertically. A 400x300
-                ' request gives a 404x326 window and a 400x300 movie. If either size fails to
-                ' convert, the movie and FlashVars are not set either.
-                Me.Height = CDbl(TextBox4.Text) + 26
-                Me.Width = CDbl(TextBox3.Text) + 4
+                ' request gives a 404x326 window and a 400x300 movie. The movie and FlashVars are
+                ' set first, so a size that fails to convert leaves only the size.
                 AxShockwaveFlash1.Movie = TextBox1.Text
                 AxShockwaveFlash1.FlashVars = TextBox2.Text
+                Me.Height = CDbl(TextBox4.Text) + 26
+                Me.Width = CDbl(TextBox3.Text) + 4
             Catch
             End Try
         End If
@@ -158,22 +165,21 @@ Public Class Form1
                 Dim file_read As System.IO.StreamReader
                 Dim fileread As String
                 file_read = File.OpenText(sFile2)
-                ' Exactly 89 lines are read, numbered 0 to 88. Indices used: 0 is "None" or not, 4
+                ' Up to 89 lines are read, numbered 0 to 88. Indices used: 0 is "None" or not, 4
                 ' to 17 are title bar images, 76 to 78 are bottom bar images, 82 is the
                 ' background, and 83 and 84 are color names. Image entries are appended to
                 ' skin_dir with no separator, so each must begin with "\".
                 For i3 As Integer = 0 To 88
                     fileread = file_read.ReadLine
-
+                    If fileread Is Nothing Then Exit For
                     Me.ListBox2.Items.Add(fileread)
                 Next
                 file_read.Close()
             End If
 
-            ' This runs only when a skin folder was named, and config.cfg must exist there.
-            ' Otherwise ListBox2 stays empty, Item(0) throws, and that exception is not caught in
-            ' Form1_Load.
-            If ListBox2.Items.Item(0).ToString = "None" Then
+            ' This runs only when a skin folder was named. Without config.cfg there ListBox2 stays
+            ' empty, and each entry read below fails in its Try.
+            If ListBox2.Items.Count = 0 OrElse ListBox2.Items.Item(0).ToString = "None" Then
                 'nothing
             Else
                 Try
@@ -235,10 +241,14 @@ Public Class Form1
             Catch
             End Try
 
-            ' Entries 83 and 84 are color names. Entry 84 colors both one-pixel side borders.
-            Me.BackColor = System.Drawing.Color.FromName(ListBox2.Items.Item(83).ToString)
-            Me.Label3.BackColor = System.Drawing.Color.FromName(ListBox2.Items.Item(84).ToString)
-            Me.Label1.BackColor = System.Drawing.Color.FromName(ListBox2.Items.Item(84).ToString)
+            ' Entries 83 and 84 are color names. Entry 84 colors both one-pixel side borders. A
+            ' config too short for them keeps the designer colors.
+            Try
+                Me.BackColor = System.Drawing.Color.FromName(ListBox2.Items.Item(83).ToString)
+                Me.Label3.BackColor = System.Drawing.Color.FromName(ListBox2.Items.Item(84).ToString)
+                Me.Label1.BackColor = System.Drawing.Color.FromName(ListBox2.Items.Item(84).ToString)
+            Catch
+            End Try
 
 
             Dim strPath As String
