@@ -67,10 +67,7 @@ Public Class FlashFormTests
     <InlineData(0)>
     <InlineData(10)>
     Public Sub G4_AMissingOrShortConfigKeepsTheBuiltInLookForWhatItLacks(lines As Integer)
-        Dim dir = Skin("config.cfg", New Dictionary(Of Integer, String))
-        Dim config = Path.Combine(dir, "config.cfg")
-        If lines = 0 Then File.Delete(config) Else File.WriteAllLines(config, File.ReadAllLines(config).Take(lines))
-        Write("flash.txt", "0" & vbCrLf & "0" & vbCrLf & dir & vbCrLf)
+        Write("flash.txt", "0" & vbCrLf & "0" & vbCrLf & Skin("config.cfg", New Dictionary(Of Integer, String), lines) & vbCrLf)
         Dim f As New KeptForm1()
         Dim designed = f.BackColor
         f.Show()

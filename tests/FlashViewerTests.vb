@@ -72,9 +72,7 @@ Public Class FlashViewerTests
 
     <Fact>
     Public Sub F5_AMissingTestTxtKeepsTheBuiltInLook()
-        Dim dir = Skin("test.txt", New Dictionary(Of Integer, String))
-        File.Delete(Path.Combine(dir, "test.txt"))
-        Write("state.txt", "0" & vbCrLf & "0" & vbCrLf & dir & vbCrLf)
+        Write("state.txt", "0" & vbCrLf & "0" & vbCrLf & Skin("test.txt", New Dictionary(Of Integer, String), 0) & vbCrLf)
         Dim f As New MainForm()
         Dim designed = f.BackColor
         f.Show()

@@ -44,8 +44,9 @@ Public MustInherit Class HandOff
     End Sub
 
     ''' <summary>A skin folder outside the startup folder: the lines of its settings file, with
-    ''' image line n naming "/n.png", an image n + 2 pixels wide, and colour lines Black.</summary>
-    Protected Function Skin(fileName As String, lines As IDictionary(Of Integer, String)) As String
+    ''' image line n naming "/n.png", an image n + 2 pixels wide, and colour lines Black. With
+    ''' kept, the file holds only its first kept lines, and none at all when kept is 0.</summary>
+    Protected Function Skin(fileName As String, lines As IDictionary(Of Integer, String), Optional kept As Integer = 89) As String
         Dim dir = Path.Combine(Path.GetTempPath(), "skin-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Skins.Add(dir)
@@ -56,7 +57,7 @@ Public MustInherit Class HandOff
                 bmp.Save(Path.Combine(dir, i & ".png"))
             End Using
         Next
-        File.WriteAllLines(Path.Combine(dir, fileName), text)
+        If kept > 0 Then File.WriteAllLines(Path.Combine(dir, fileName), text.Take(kept))
         Return dir
     End Function
 

@@ -101,10 +101,7 @@ Public Class WebPlayerTests
     <InlineData(0)>
     <InlineData(10)>
     Public Sub W5_AMissingOrShortConfigKeepsTheBuiltInLookForWhatItLacks(lines As Integer)
-        Dim dir = Skin("config.cfg", New Dictionary(Of Integer, String) From {{0, "Skin"}})
-        Dim config = Path.Combine(dir, "config.cfg")
-        If lines = 0 Then File.Delete(config) Else File.WriteAllLines(config, File.ReadAllLines(config).Take(lines))
-        Write("web.txt", "0" & vbCrLf & "0" & vbCrLf & dir & vbCrLf)
+        Write("web.txt", "0" & vbCrLf & "0" & vbCrLf & Skin("config.cfg", New Dictionary(Of Integer, String), lines) & vbCrLf)
         Dim f As New KeptForm1()
         Dim designed = {f.BackColor, f.Label2.ForeColor}
         f.Show()
