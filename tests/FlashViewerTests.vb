@@ -5,7 +5,7 @@ Public Class FlashViewerTests
     Inherits HandOff
 
     Public Sub New()
-        AppSettings.AppValues.DisplayName = Nothing
+        AppSettings.AppValues.SkinFolder = Nothing
     End Sub
 
     <Fact>

@@ -1,7 +1,7 @@
 Namespace AppSettings
     Module AppValues
-        Public RetryCount As Integer
-        Public MaxAttempts As Integer
-        Public DisplayName As String
+        Public MouseOffsetX As Integer
+        Public MouseOffsetY As Integer
+        Public SkinFolder As String
     End Module
 End Namespace

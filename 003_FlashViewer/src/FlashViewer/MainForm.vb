@@ -8,7 +8,7 @@ Namespace FlashViewer
 Public Class MainForm
     Private Declare Sub keybd_event Lib "user32.dll" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long)
     Private Const VK_CONTROL As Integer = &H11
-    Private Const KEYEVENTF_EXITMODE As Integer = 1
+    Private Const KEYEVENTF_EXTENDEDKEY As Integer = 1
     Private Const KEYEVENTF_KEYUP As Integer = 2
 
     Public Sub New()
@@ -22,7 +22,7 @@ Public Class MainForm
     End Sub
 
     'Esta función ejecuta el código fuente "Actualizar fondo"
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim loo As Integer
         Dim myPath As String = Application.StartupPath & "\ontop.txt"
         Dim myoReader As System.IO.StreamReader
@@ -79,7 +79,7 @@ Public Class MainForm
             Catch
             End Try
             myinfo2 = myoReader2.ReadLine
-            AppValues.DisplayName = myinfo2
+            AppValues.SkinFolder = myinfo2
             myoReader2.Close()
 
         End If
@@ -95,15 +95,15 @@ Public Class MainForm
 
             Dim loop3 As Integer = 1
             Dim loopchecker3 As Boolean = False
-            Dim nu3 As Integer
+            Dim byteOffset As Integer
 
             Do Until loop3 = 5
 
-                sr.BaseStream.Seek(nu3, System.IO.SeekOrigin.Begin)
+                sr.BaseStream.Seek(byteOffset, System.IO.SeekOrigin.Begin)
 
                 If sr.Read(buffer, 0, 1) = 0 Then Exit Do
 
-                nu3 = nu3 + System.Text.Encoding.UTF8.GetByteCount(buffer)
+                byteOffset = byteOffset + System.Text.Encoding.UTF8.GetByteCount(buffer)
 
                 Me.TextBox5.Text = New String(buffer)
 
@@ -161,27 +161,27 @@ Public Class MainForm
         Catch
         End Try
 
-        If AppValues.DisplayName = "" Then
+        If AppValues.SkinFolder = "" Then
             Exit Sub
 
         End If
-        Dim folder3 As String = AppValues.DisplayName & "\test.txt"
+        Dim configFile As String = AppValues.SkinFolder & "\test.txt"
 
         'Toda esta parte lee el archivo de configuración "test.txt"  y obtiene todas las rutas
         'de los archivos del tema; frames, fondo, botones, colores etc
-        If System.IO.File.Exists(folder3) = True Then
+        If System.IO.File.Exists(configFile) = True Then
             Me.FileListBox.Items.Clear()
             ' Create an instance of StreamReader to read from a file.
-            Dim EFX As String
-            Dim sr As StreamReader = File.OpenText(folder3)
-            Dim ng As Integer = 0
+            Dim sline As String
+            Dim sr As StreamReader = File.OpenText(configFile)
+            Dim lineCount As Integer = 0
             Do
 
-                EFX = sr.ReadLine
-                If EFX Is Nothing Then Exit Do
-                Me.FileListBox.Items.Add(EFX)
-                ng += 1
-            Loop While ng <= 88
+                sline = sr.ReadLine
+                If sline Is Nothing Then Exit Do
+                Me.FileListBox.Items.Add(sline)
+                lineCount += 1
+            Loop While lineCount <= 88
 
             sr.Close()
 
@@ -192,36 +192,36 @@ Public Class MainForm
         'Ej: C:\tema\fondo.jpg
         If Me.FileListBox.Items.Count > 0 AndAlso Me.FileListBox.Items(0).ToString <> "" Then
             Try
-                Me.BackgroundImage = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(82).ToString)
+                Me.BackgroundImage = Image.FromFile(AppValues.SkinFolder & Me.FileListBox.Items(82).ToString)
             Catch
             End Try
 
         End If
 
         Try
-            Me.PictureBox17.Image = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(4).ToString)
+            Me.PictureBox17.Image = Image.FromFile(AppValues.SkinFolder & Me.FileListBox.Items(4).ToString)
         Catch
         End Try
 
         Try
-            Me.DragHandle.BackgroundImage = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(5).ToString)
+            Me.DragHandle.BackgroundImage = Image.FromFile(AppValues.SkinFolder & Me.FileListBox.Items(5).ToString)
         Catch
         End Try
         Try
-            Me.PictureBox11.Image = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(6).ToString)
+            Me.PictureBox11.Image = Image.FromFile(AppValues.SkinFolder & Me.FileListBox.Items(6).ToString)
         Catch
         End Try
 
         If TopMost = True Then
             Try
-                Me.PictureBox12.Image = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(9).ToString)
+                Me.PictureBox12.Image = Image.FromFile(AppValues.SkinFolder & Me.FileListBox.Items(9).ToString)
             Catch
                 Me.PictureBox12.Image = ResourceHelper.eb
             End Try
 
         Else
             Try
-                Me.PictureBox12.Image = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(12).ToString)
+                Me.PictureBox12.Image = Image.FromFile(AppValues.SkinFolder & Me.FileListBox.Items(12).ToString)
             Catch
                 Me.PictureBox12.Image = ResourceHelper.eb
             End Try
@@ -229,20 +229,20 @@ Public Class MainForm
         End If
 
         Try
-            Me.PictureBox1.Image = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(15).ToString)
+            Me.PictureBox1.Image = Image.FromFile(AppValues.SkinFolder & Me.FileListBox.Items(15).ToString)
         Catch
         End Try
 
         Try
-            Me.PictureBox3.Image = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(76).ToString)
+            Me.PictureBox3.Image = Image.FromFile(AppValues.SkinFolder & Me.FileListBox.Items(76).ToString)
         Catch
         End Try
         Try
-            Me.PictureBox4.BackgroundImage = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(77).ToString)
+            Me.PictureBox4.BackgroundImage = Image.FromFile(AppValues.SkinFolder & Me.FileListBox.Items(77).ToString)
         Catch
         End Try
         Try
-            Me.PictureBox5.Image = Image.FromFile(AppValues.DisplayName & Me.FileListBox.Items(78).ToString)
+            Me.PictureBox5.Image = Image.FromFile(AppValues.SkinFolder & Me.FileListBox.Items(78).ToString)
 
         Catch
         End Try
@@ -256,18 +256,18 @@ Public Class MainForm
         End Try
 
         Dim dir As New IO.DirectoryInfo(Application.StartupPath)
-        Dim upperbound2 As Integer
+        Dim xmlCount As Integer
         Dim files() As IO.FileSystemInfo
         files = dir.GetFileSystemInfos("*.xml")
         For loo = 0 To files.GetUpperBound(0)
 
 
-            upperbound2 = upperbound2 + 1
+            xmlCount = xmlCount + 1
 
 
         Next loo
 
-        If upperbound2 > 2 Then
+        If xmlCount > 2 Then
 
             Me.Dispose()
 
@@ -277,15 +277,15 @@ Public Class MainForm
         Dim diry As New IO.DirectoryInfo(dirx)
         Dim filez() As IO.DirectoryInfo
         filez = diry.GetDirectories()
-        Dim upperbound3 As Integer
+        Dim dirCount As Integer
 
         For loo = 0 To filez.GetUpperBound(0)
 
-            upperbound3 = upperbound3 + 1
+            dirCount = dirCount + 1
 
         Next loo
 
-        If upperbound3 > 0 Then
+        If dirCount > 0 Then
             Me.Dispose()
         End If
 
@@ -294,8 +294,8 @@ Public Class MainForm
 #Region " Movement And Cursor "
 
     Private Sub PictureBox17_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        AppValues.RetryCount = MousePosition.X - Me.Location.X
-        AppValues.MaxAttempts = MousePosition.Y - Me.Location.Y
+        AppValues.MouseOffsetX = MousePosition.X - Me.Location.X
+        AppValues.MouseOffsetY = MousePosition.Y - Me.Location.Y
 
 
     End Sub
@@ -306,8 +306,8 @@ Public Class MainForm
 
     Private Sub DragHandle_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If MouseButtons = Windows.Forms.MouseButtons.Left Then
-            Me.Left = MousePosition.X - AppValues.RetryCount
-            Me.Top = MousePosition.Y - AppValues.MaxAttempts
+            Me.Left = MousePosition.X - AppValues.MouseOffsetX
+            Me.Top = MousePosition.Y - AppValues.MouseOffsetY
         End If
     End Sub
 #End Region
@@ -319,8 +319,8 @@ Public Class MainForm
     End Sub
 
     Private Sub RefreshTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
-        keybd_event(VK_CONTROL, 0, KEYEVENTF_EXITMODE, 0)
-        keybd_event(VK_CONTROL, 0, KEYEVENTF_EXITMODE Or KEYEVENTF_KEYUP, 0)
+        keybd_event(VK_CONTROL, 0, KEYEVENTF_EXTENDEDKEY, 0)
+        keybd_event(VK_CONTROL, 0, KEYEVENTF_EXTENDEDKEY Or KEYEVENTF_KEYUP, 0)
     End Sub
 
 
