@@ -11,12 +11,12 @@ Public Class Form1
         settings = Application.StartupPath & "\settings.cfg"
         If File.Exists(settings) Then
             Dim setting_txt As IO.StreamReader = File.OpenText(settings)
-            Dim wjk As String = setting_txt.ReadLine
+            Dim setting_line As String = setting_txt.ReadLine
             Try
                 ' The first line of settings.cfg is converted to Boolean ("True"/"False"). Text
                 ' that does not convert throws and is ignored, leaving the designer default
                 ' TopMost = True.
-                If wjk Then
+                If setting_line Then
                     Me.TopMost = True
                 Else
                     Me.TopMost = False
@@ -64,7 +64,7 @@ Public Class Form1
         Dim isfile2 As String
         isfile2 = Application.StartupPath & "\web2.txt"
         If File.Exists(isfile2) Then
-            Dim writeflag As Integer
+            Dim byteOffset As Integer
             Dim istream As System.IO.Stream
             istream = System.IO.File.OpenRead(isfile2)
             Dim sr As New System.IO.StreamReader(istream, System.Text.Encoding.UTF8)
@@ -73,11 +73,11 @@ Public Class Form1
             Dim nextflag As Boolean = False
             While (i < 6)
                 ' Seek moves the underlying stream, not the reader. Discarding the buffer makes
-                ' the next Read start at the new offset. writeflag advances by the UTF-8 bytes of
+                ' the next Read start at the new offset. byteOffset advances by the UTF-8 bytes of
                 ' each character read.
-                sr.BaseStream.Seek(writeflag, System.IO.SeekOrigin.Begin)
+                sr.BaseStream.Seek(byteOffset, System.IO.SeekOrigin.Begin)
                 If sr.Read(strarray, 0, 1) = 0 Then Exit While
-                writeflag = writeflag + System.Text.Encoding.UTF8.GetByteCount(strarray)
+                byteOffset = byteOffset + System.Text.Encoding.UTF8.GetByteCount(strarray)
                 TextBox4.Text = New String(strarray)
                 If i < 6 Then
                     If TextBox4.Text = "|" Then
@@ -135,11 +135,11 @@ Public Class Form1
         If skin_dir = "" Then
             Exit Sub
         End If
-        Dim config_dir As String
-        config_dir = skin_dir & "\config.cfg"
-        If File.Exists(config_dir) Then
+        Dim config_file As String
+        config_file = skin_dir & "\config.cfg"
+        If File.Exists(config_file) Then
             ListBox2.Items.Clear()
-            Dim input As IO.StreamReader = File.OpenText(config_dir)
+            Dim input As IO.StreamReader = File.OpenText(config_file)
             Dim sline As String
             ' Reads entries 0 to 88, or fewer when config.cfg ends early.
             For i As Integer = 0 To 88 Step 1
@@ -223,8 +223,8 @@ Public Class Form1
 
 
         Dim newdir As String = Application.StartupPath
-        Dim xxx As New DirectoryInfo(newdir)
-        Dim fileInfoArr As FileSystemInfo() = xxx.GetFileSystemInfos("*.dll")
+        Dim startupDir As New DirectoryInfo(newdir)
+        Dim fileInfoArr As FileSystemInfo() = startupDir.GetFileSystemInfos("*.dll")
         Dim dllCount As Integer = 0
         ' GetUpperBound(0) is -1 for an empty array, so the loop runs zero times and dllCount
         ' stays 0.
@@ -234,9 +234,7 @@ Public Class Form1
         ' Any .dll file in the startup folder disposes the form before it is shown.
         If dllCount > 0 Then Me.Dispose()
 
-        Dim newdir2 As String = Application.StartupPath
-        Dim xxx2 As New DirectoryInfo(newdir2)
-        Dim fileInfoArr2 As DirectoryInfo() = xxx.GetDirectories()
+        Dim fileInfoArr2 As DirectoryInfo() = startupDir.GetDirectories()
         Dim dirCount As Integer = 0
         For dirIndex As Integer = 0 To fileInfoArr2.GetUpperBound(0) Step 1
             dirCount = dirCount + 1
@@ -277,33 +275,28 @@ Public Class Form1
     End Sub
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
         ' Records the cursor offset inside the window when the drag starts.
-        a = Control.MousePosition.X - Me.Location.X
-        b = Control.MousePosition.Y - Me.Location.Y
+        MouseOffsetX = Control.MousePosition.X - Me.Location.X
+        MouseOffsetY = Control.MousePosition.Y - Me.Location.Y
     End Sub
     Private Sub PictureBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         If Control.MouseButtons = Windows.Forms.MouseButtons.Left Then
-            Dim tmpX As Integer = Control.MousePosition.X - Me.Location.X
-            Dim tmpY As Integer = Control.MousePosition.Y - Me.Location.Y
-            ' Location.X + tmpX - a equals MousePosition.X - a, so the cursor keeps its grab
-            ' offset. For example, a press at x 500 with the form at 400 gives a = 100; moving to
-            ' 530 puts Left at 430.
-            Me.Left = Me.Location.X + tmpX - a
-            Me.Top = Me.Location.Y + tmpY - b
+            ' The cursor keeps its grab offset. For example, a press at x 500 with the form at 400
+            ' gives MouseOffsetX = 100; moving to 530 puts Left at 430.
+            Me.Left = Control.MousePosition.X - MouseOffsetX
+            Me.Top = Control.MousePosition.Y - MouseOffsetY
         End If
     End Sub
     ''' <summary>
     ''' PictureBox5, the top strip, drags the window the same way as PictureBox1.
     ''' </summary>
     Private Sub PictureBox5_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseDown
-        a = Control.MousePosition.X - Me.Location.X
-        b = Control.MousePosition.Y - Me.Location.Y
+        MouseOffsetX = Control.MousePosition.X - Me.Location.X
+        MouseOffsetY = Control.MousePosition.Y - Me.Location.Y
     End Sub
     Private Sub PictureBox5_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseMove
         If Control.MouseButtons = Windows.Forms.MouseButtons.Left Then
-            Dim tmpX As Integer = Control.MousePosition.X - Me.Location.X
-            Dim tmpY As Integer = Control.MousePosition.Y - Me.Location.Y
-            Me.Left = Me.Location.X + tmpX - a
-            Me.Top = Me.Location.Y + tmpY - b
+            Me.Left = Control.MousePosition.X - MouseOffsetX
+            Me.Top = Control.MousePosition.Y - MouseOffsetY
         End If
     End Sub
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click

@@ -1,13 +1,7 @@
 Module Module1
-    ''' <summary>
-    ''' Nothing until assigned.
-    ''' </summary>
     Public skin_dir As String
-    Public a As Integer
-    Public b As Integer
-    ''' <summary>
-    ''' Starts True; stays True until something sets it False.
-    ''' </summary>
+    Public MouseOffsetX As Integer
+    Public MouseOffsetY As Integer
     Public restart As Boolean = True
 
 

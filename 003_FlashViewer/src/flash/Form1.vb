@@ -88,7 +88,7 @@ Public Class Form1
             s = File.OpenRead(Rfile_2)
             file_read = New StreamReader(s, System.Text.Encoding.UTF8)
             Dim i As Integer
-            Dim i2 As Integer
+            Dim byteOffset As Integer
             Dim check As Boolean
 
 
@@ -98,11 +98,11 @@ Public Class Form1
             i = 1
             check = False
             Do Until i >= 5
-                ' Each step seeks the base stream to byte offset i2, which advances by the UTF-8
-                ' bytes of each character read.
-                file_read.BaseStream.Seek(i2, SeekOrigin.Begin)
+                ' Each step seeks the base stream to byteOffset, which advances by the UTF-8 bytes of
+                ' each character read.
+                file_read.BaseStream.Seek(byteOffset, SeekOrigin.Begin)
                 If file_read.Read(buf, 0, 1) = 0 Then Exit Do
-                i2 += Encoding.UTF8.GetByteCount(buf)
+                byteOffset += Encoding.UTF8.GetByteCount(buf)
 
                 TextBox5.Text = New String(buf)
                 If i < 5 Then
@@ -254,7 +254,7 @@ Public Class Form1
             Dim strPath As String
             Dim diInfo As IO.DirectoryInfo
             Dim intLoop As Integer
-            Dim Value_1, Value_2 As Integer
+            Dim dllCount, dirCount As Integer
 
             '設定欲搜尋的資料夾路徑 
             strPath = Application.StartupPath
@@ -268,31 +268,26 @@ Public Class Form1
 
             '迴圈：由 0 到 UpperBound，為搜尋到的檔案數（如果沒有符合條件的檔案存在，則 UpperBound 會是 -1，始終會略過 For 迴圈，因為起始值大於終止值） 
             For intLoop = 0 To fsiInfos.GetUpperBound(0)
-                Value_1 += 1
+                dllCount += 1
             Next
 
             ' When the startup folder holds more than two .dll files, the form disposes itself
             ' during load.
-            If Value_1 > 2 Then
+            If dllCount > 2 Then
                 Me.Dispose()
             End If
 
-            Dim strPath2 As String
-            Dim diInfo2 As IO.DirectoryInfo
             Dim fsiInfo2() As IO.FileSystemInfo
             Dim intLoop2 As Integer
-
-            strPath2 = Application.StartupPath '設定欲搜尋的資料夾路徑，例如 "D:\" 
-            diInfo2 = New IO.DirectoryInfo(strPath2) '取得該資料夾路徑的資料：建立 DirectoryInfo 物件 
 
             fsiInfo2 = diInfo.GetDirectories
 
             For intLoop2 = 0 To fsiInfo2.GetUpperBound(0)
-                Value_2 += 1
+                dirCount += 1
             Next
 
             ' Any subfolder in the startup folder also disposes the form.
-            If Value_2 > 0 Then
+            If dirCount > 0 Then
                 Me.Dispose()
             End If
 
@@ -319,17 +314,17 @@ Public Class Form1
     End Sub
 
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
-        ' a and b hold the cursor offset from the window corner at press time. Example: cursor at
-        ' 500 with Left 450 gives a = 50, and moving to 600 gives Left = 550.
-        a = MousePosition.X - Me.Location.X '相對滑鼠位置＝滑鼠螢幕位置－容器的螢幕位置 
-        b = MousePosition.Y - Me.Location.Y '相對滑鼠位置＝滑鼠螢幕位置－容器的螢幕位置 
+        ' MouseOffsetX and MouseOffsetY hold the cursor offset from the window corner at press
+        ' time. Example: cursor at 500 with Left 450 gives MouseOffsetX = 50, and moving to 600
+        ' gives Left = 550.
+        MouseOffsetX = MousePosition.X - Me.Location.X '相對滑鼠位置＝滑鼠螢幕位置－容器的螢幕位置 
+        MouseOffsetY = MousePosition.Y - Me.Location.Y '相對滑鼠位置＝滑鼠螢幕位置－容器的螢幕位置 
     End Sub
 
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         If Control.MouseButtons = Windows.Forms.MouseButtons.Left Then
-            ' This reduces to MousePosition.X - a, which keeps the grabbed point under the cursor.
-            Me.Left = Me.Location.X + (MousePosition.X - Me.Location.X) - a
-            Me.Top = Me.Location.Y + (MousePosition.Y - Me.Location.Y) - b
+            Me.Left = MousePosition.X - MouseOffsetX
+            Me.Top = MousePosition.Y - MouseOffsetY
 
         End If
     End Sub
@@ -337,14 +332,14 @@ Public Class Form1
 
 
     Private Sub PictureBox5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseDown
-        a = MousePosition.X - Me.Location.X '相對滑鼠位置＝滑鼠螢幕位置－容器的螢幕位置 
-        b = MousePosition.Y - Me.Location.Y '相對滑鼠位置＝滑鼠螢幕位置－容器的螢幕位置 
+        MouseOffsetX = MousePosition.X - Me.Location.X '相對滑鼠位置＝滑鼠螢幕位置－容器的螢幕位置 
+        MouseOffsetY = MousePosition.Y - Me.Location.Y '相對滑鼠位置＝滑鼠螢幕位置－容器的螢幕位置 
     End Sub
 
     Private Sub PictureBox5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseMove
         If Control.MouseButtons = Windows.Forms.MouseButtons.Left Then
-            Me.Left = Me.Location.X + (MousePosition.X - Me.Location.X) - a
-            Me.Top = Me.Location.Y + (MousePosition.Y - Me.Location.Y) - b
+            Me.Left = MousePosition.X - MouseOffsetX
+            Me.Top = MousePosition.Y - MouseOffsetY
 
         End If
     End Sub
