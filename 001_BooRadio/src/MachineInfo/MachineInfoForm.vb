@@ -8,7 +8,7 @@ Partial Public Class MachineInfoForm
         AddHandler RefreshButton.Click, AddressOf RefreshButton_Click
     End Sub
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MachineInfoForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBox1.Text = System.Environment.MachineName
         Dim nombre As String
         nombre = System.Environment.MachineName
@@ -79,11 +79,11 @@ Partial Public Class MachineInfoForm
                 Exit Sub
             End Try
             Try
-                TextBox8.Text = MediaPlayers.MediaPlayerForm.TreeView2.SelectedNode.Parent.Text.ToString
+                TextBox8.Text = MediaPlayers.MediaPlayerForm.TreeView2.SelectedNode.Parent.Text
             Catch
                 Exit Sub
             End Try
-            TextBox5.Text = MediaPlayers.MediaPlayerForm.TreeView2.SelectedNode.Text.ToString
+            TextBox5.Text = MediaPlayers.MediaPlayerForm.TreeView2.SelectedNode.Text
         End If
         If (Core.AppSettings.IsConnected = False) Then
             TextBox4.Text = ""
@@ -95,16 +95,16 @@ Partial Public Class MachineInfoForm
                 Exit Sub
             End Try
             Try
-                TextBox8.Text = MediaPlayers.MediaPlayerForm.CategoryTree.SelectedNode.Parent.Text.ToString
+                TextBox8.Text = MediaPlayers.MediaPlayerForm.CategoryTree.SelectedNode.Parent.Text
             Catch
                 Exit Sub
             End Try
-            TextBox5.Text = MediaPlayers.MediaPlayerForm.CategoryTree.SelectedNode.Text.ToString
+            TextBox5.Text = MediaPlayers.MediaPlayerForm.CategoryTree.SelectedNode.Text
         End If
     End Sub
 
     Private Sub RefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Form3_Load(sender, e)
+        MachineInfoForm_Load(sender, e)
     End Sub
 
     Private Sub SiteLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SiteLink.LinkClicked

@@ -33,12 +33,12 @@ Public Class MediaPlayerForm
 
     Public Sub HandleTreeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CategoryTree.KeyDown
         If CategoryTree.SelectedNode IsNot Nothing AndAlso (Not CategoryTree.SelectedNode.Level = 0 Or AppSettings.AllowRootEdit Or AppSettings.AllowEnterKey) AndAlso e.KeyData = Keys.Return Then
-            gp(sender, e)
+            PlaySelectedNode(sender, e)
         End If
     End Sub
 
 
-    Private Sub gp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PlaySelectedNode(ByVal sender As Object, ByVal e As System.EventArgs)
         Player.URL = CategoryTree.SelectedNode.Name
     End Sub
 
