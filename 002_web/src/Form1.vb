@@ -36,22 +36,22 @@ Public Class Form1
         Dim isfile As String
         isfile = Application.StartupPath & "\web.txt"
         If File.Exists(isfile) Then
-            Dim output As IO.StreamReader = File.OpenText(isfile)
-            Dim sline As String = output.ReadLine
+            Dim web_txt As IO.StreamReader = File.OpenText(isfile)
+            Dim sline As String = web_txt.ReadLine
             ' web.txt holds three lines: left, then top, then skin folder. A left or top that does
             ' not convert to Integer is ignored, like a bad settings.cfg.
             Try
                 Me.Left = sline
             Catch ex As Exception
             End Try
-            sline = output.ReadLine
+            sline = web_txt.ReadLine
             Try
                 Me.Top = sline
             Catch ex As Exception
             End Try
-            sline = output.ReadLine
+            sline = web_txt.ReadLine
             skin_dir = sline
-            output.Close()
+            web_txt.Close()
         End If
         Try
             System.IO.File.Delete(isfile)
